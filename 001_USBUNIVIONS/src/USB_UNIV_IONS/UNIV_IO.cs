@@ -811,10 +811,9 @@ namespace USB_UNIV_IONS
 
 			do
 			{
-				// A failed read marks a reply and returns 0; a successful read keeps polling every
-				// 10 ms until the deadline, then returns 1. The sense is the opposite of
-				// ReadDataViaBulkTransfer's result.
-				if (!ReadDataViaBulkTransfer()) // 1回目受信確認
+				// A successful read is the reply and returns 0; a failed read keeps polling every
+				// 10 ms until the deadline, then returns 1.
+				if (ReadDataViaBulkTransfer()) // 1回目受信確認
 				{
 					erf = 0;
 					break;
