@@ -234,6 +234,7 @@ Partial Friend Class frmUsbUVIOMain
             lblIO2.Item(ii).Enabled = False
         Next ii
         cmdOutClr.Enabled = False
+        AllDisenable()
         Exit Sub
 ErOut:
         Resume Next

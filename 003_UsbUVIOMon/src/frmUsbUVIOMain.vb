@@ -361,7 +361,7 @@ Partial Friend Class frmUsbUVIOMain
 		Xoffset = X - 7
 		Yoffset = Y
 		
-		XI = Xoffset \ Xwidth * 2
+		XI = (Xoffset \ Xwidth) * 2
 		HpX = Xoffset Mod Xwidth
 		If 168 >= HpX And HpX >= 24 And XI <= 14 Then FlgX = - 1
 		YI = Yoffset \ Ywidth
@@ -446,7 +446,7 @@ Partial Friend Class frmUsbUVIOMain
 		Xoffset = X - 7
 		Yoffset = Y
 		
-		XI = Xoffset \ Xwidth * 2
+		XI = (Xoffset \ Xwidth) * 2
 		HpX = Xoffset Mod Xwidth
 		If 168 >= HpX And HpX >= 24 And XI <= 14 Then FlgX = - 1
 		YI = Yoffset \ Ywidth
