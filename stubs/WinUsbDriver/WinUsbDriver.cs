@@ -129,17 +129,8 @@ namespace WinUsbDriver
 						reply = "FC0" + Fitted.ToString("X2");
 						break;
 					case "FB":
-						int board = Hex(cmd, 2, 1);
-						var sb = new StringBuilder("FB" + cmd.Substring(2, 1) + "0");
-						for (int k = 0; k < 8; k++)
-						{
-							int v = 0;
-							for (int j = 0; j < 8; j++)
-								if (outputs[board, k * 8 + j + 1])
-									v |= 1 << j;
-							sb.Append((v & 0xF).ToString("X")).Append((v >> 4).ToString("X"));
-						}
-						reply = sb.ToString();
+						// Two digits a byte, low nibble first, are the points' digits in their order.
+						reply = "FB" + cmd.Substring(2, 1) + "0" + Points(Hex(cmd, 2, 1), 1, 64, "");
 						break;
 					case "KW":
 						var p = new Pulse { Pole = Hex(cmd, 2, 1), Board = Hex(cmd, 3, 1), Pin = Hex(cmd, 4, 2), Width = Hex(cmd, 6, 5), Start = boardClock };

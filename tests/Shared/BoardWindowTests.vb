@@ -128,9 +128,13 @@ Public MustInherit Class BoardWindowTests
     Public Sub ClickOnAMonitorPointSwitchesThatOutput()
         OpenGroup(0)
         ' 500 twips across and 75 down hit bit 3 of the row; 2000 across is past the last cell.
-        Dim x As Integer = CInt(Run(Function() 500 * form.CreateGraphics().DpiX / 1440))
-        Dim y As Integer = CInt(Run(Function() 75 * form.CreateGraphics().DpiY / 1440))
-        Dim beyond As Integer = CInt(Run(Function() 2000 * form.CreateGraphics().DpiX / 1440))
+        Dim dpi As Drawing.SizeF = Run(Function()
+                                           Using g As Drawing.Graphics = form.CreateGraphics()
+                                               Return New Drawing.SizeF(g.DpiX, g.DpiY)
+                                           End Using
+                                       End Function)
+        Dim x As Integer = CInt(500 * dpi.Width / 1440), y As Integer = CInt(75 * dpi.Height / 1440)
+        Dim beyond As Integer = CInt(2000 * dpi.Width / 1440)
         Assert.True(WaitFor(Function() form.lblIO(2).Text = " 0 0 0 0 0 0 0 0"))
         Run(Sub()
                 MouseDown(form.lblIO(2), x, y)
