@@ -242,7 +242,7 @@ Module USB_UVIO_WB
         If (nNo > 6) Or (BD > 8) Then Return CType(0, Int32)
         stpin = CType(nNo * 8 + 1, Short)
         Stmp = UioInputPoint(BD, nBuffer, stpin, 32)
-        Return CType(Val("&H" & Stmp) And &HFFFFFFFF, Int32)
+        Return CType(Val("&H" & Stmp & "&") And &HFFFFFFFF, Int32)
     End Function
 
     Public Function UioBitIinp(ByRef BD As Short, ByRef pin As Short) As Short
@@ -293,7 +293,7 @@ Module USB_UVIO_WB
         If (nNo > 6) Or (BD > 8) Then Return CType(0, Int32)
         stpin = CType(nNo * 8 + 1, Short)
         Stmp = UioQinputPoint(BD, nBuffer, stpin, 32)
-        Return CType(Val("&H" & Stmp) And &HFFFFFFFF, Int32)
+        Return CType(Val("&H" & Stmp & "&") And &HFFFFFFFF, Int32)
     End Function
 
     Public Function UioBitQinp(ByRef BD As Short, ByRef pin As Short) As Short

@@ -641,7 +641,7 @@ ErrorHandler:
 		Dim Dt As Integer
 		
 		ByteG = Val(cmbDWordBD.Text)
-		Dt = Val("&H" & txtDWordDT.Text)
+		Dt = Val("&H" & txtDWordDT.Text & "&")
 		
 		' DWord rows map to byte offsets 0 and 4.
 		Select Case cmbDWordPIN.SelectedIndex

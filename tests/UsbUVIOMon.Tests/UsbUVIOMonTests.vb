@@ -36,6 +36,9 @@ Public Class UsbUVIOMonTests
                 form.txtDWordDT.Text = "ABCD1234"
                 form.cmdDWordOut.PerformClick()
                 Assert.Equal(&HABCD1234, UioQinputDword(1, 4))
+                form.txtDWordDT.Text = "0000ABCD"
+                form.cmdDWordOut.PerformClick()
+                Assert.Equal(&HABCD, UioQinputDword(1, 4))
                 Assert.Equal(&H6C93S, UioQinputWord(1, 2))
             End Sub)
     End Sub
@@ -84,6 +87,9 @@ Public Class UsbUVIOMonTests
                 form.cmbDWordInPIN.SelectedIndex = 1
                 form.cmdDWordInp.PerformClick()
                 Assert.Equal("0012ABCD", form.lblDWordInDT.Text)
+                UioOutputDWord(1, 4, &HABCD)
+                form.cmdDWordInp.PerformClick()
+                Assert.Equal("0000ABCD", form.lblDWordInDT.Text)
                 form.cmbBtInPIN.SelectedIndex = 2
                 form.cmdBitInp.PerformClick()
                 Assert.Equal("1", form.lblBitInDT.Text)
