@@ -153,6 +153,9 @@ public class Form1Tests : IDisposable
 		form.txtByteDT.Text = "A5";
 		form.cmdByteOut.PerformClick();
 		Assert.Equal(0xA5, UNIV_IO.QinputByte(2, 2));
+		form.txtByteDT.Text = "";
+		form.cmdByteOut.PerformClick();
+		Assert.Equal(0, UNIV_IO.QinputByte(2, 2));
 		form.cmbWordPIN.SelectedIndex = 1;
 		form.txtWordDT.Text = "6C93";
 		form.cmdWordOut.PerformClick();
@@ -201,6 +204,7 @@ public class Form1Tests : IDisposable
 		form.cmbDWordInPIN.SelectedIndex = 1;
 		form.cmdDWordInp.PerformClick();
 		Assert.Equal("FEDCBA98", form.lblDWordInDT.Text);
+		Assert.Equal(0xFEDCBA98L, UNIV_IO.InputDword(1, 4));
 		form.cmbBtInPIN.SelectedIndex = 3;
 		form.cmdBitInp.PerformClick();
 		Assert.Equal("1", form.lblBitInDT.Text);
@@ -318,6 +322,8 @@ public class Form1Tests : IDisposable
 	[Fact]
 	public void OutOfRangeCallsReturnEmptyOrZeroWithoutSending()
 	{
+		Open();
+		UNIV_IO.gRcv = "nothing sent";
 		Assert.Equal("", UNIV_IO.OutputByte(1, 8, 0xFF));
 		Assert.Equal("", UNIV_IO.OutputWord(9, 0, 0xFFFF));
 		Assert.Equal("", UNIV_IO.OutputDWord(1, 7, 1));
@@ -325,6 +331,24 @@ public class Form1Tests : IDisposable
 		Assert.Equal(0, UNIV_IO.InputWord(9, 0));
 		Assert.Equal(0L, UNIV_IO.InputDword(1, 7));
 		Assert.Equal(0, UNIV_IO.BitIinp(1, 65));
+		Assert.Equal(0L, UNIV_IO.InputDword(1, 5));
+		Assert.Equal("nothing sent", UNIV_IO.gRcv);
+	}
+
+	// USB_UNIV_IO, the second board library, against the same board.
+	[Fact]
+	public void SecondLibraryReadsDWordsUnsignedKeepsThemInRangeAndReportsAClosedDevice()
+	{
+		Assert.True(USB_UNIV_IO.USB_Open());
+		USB_UNIV_IO.OutputDWord(1, 4, 0xFEDCBA98);
+		Assert.Equal(0xFEDCBA98L, USB_UNIV_IO.InputDword(1, 4));
+		USB_UNIV_IO.gRcv = "nothing sent";
+		Assert.Equal("", USB_UNIV_IO.OutputDWord(1, 5, 1));
+		Assert.Equal(0L, USB_UNIV_IO.InputDword(1, 5));
+		Assert.Equal("nothing sent", USB_UNIV_IO.gRcv);
+		USB_UNIV_IO.USB_Close();
+		USB_UNIV_IO.gRcv = "";
+		Assert.StartsWith("Time Out!", CloseMessageBox(USB_UNIV_IO.GetStatus));
 	}
 
 	[Fact]

@@ -362,7 +362,7 @@ namespace USB_UNIV_IONS
 		//outstr ; 出力データ
 		public static string OutputDWord(int BD, int nNo, long dwDat)
 		{
-			if (nNo > 6 || BD > 8)
+			if (nNo > 4 || BD > 8)
 				return "";
 			long Dat = dwDat & 4294967295L;
 			int ptNum = nNo * 8 + 1;
@@ -459,11 +459,11 @@ namespace USB_UNIV_IONS
 		//InpData ; 入力データ
 		public static long InputDword(int BD, int nNo)
 		{
-			if (nNo > 6 || BD > 8)
+			if (nNo > 4 || BD > 8)
 				return 0;
 			int ptNum = nNo * 8 + 1;
 			string InpStr = InputPoint(BD, ptNum, 32);
-			long InpData = HexToInt(InpStr);
+			long InpData = HexToInt(InpStr) & 4294967295L;
 
 			return InpData;
 		}
@@ -636,8 +636,12 @@ namespace USB_UNIV_IONS
 		public static void GetStatus()
 		{
 			flg = UsbSndGetRep("FC", 0);
-			// Status is read from reply characters 3..4 without checking flg, so an empty reply
-			// throws here.
+			// Status is read from reply characters 3..4 only after the FC reply came back.
+			if (flg != 0)
+			{
+				TimeOutMessage();
+				return;
+			}
 			ExtIoF = HexToInt(gRcv.Substring(3, 2));
 			WaitH(10);
 
@@ -653,8 +657,7 @@ namespace USB_UNIV_IONS
 			// Only bits 4 and 5 are kept, so pn can only be 0x00, 0x10, 0x20 or 0x30.
 			pn &= 0x30;
 			int rc = UsbSndGetRep("FB" + RightStr("0" + pn.ToString("X"), 2), 0);
-			// Checks the shared flg from the last command and ignores rc from this one.
-			if (flg != 0)
+			if (rc != 0)
 				TimeOutMessage();
 
 			return gRcv.Substring(5);
@@ -805,8 +808,8 @@ namespace USB_UNIV_IONS
 		public static int UsbGetRep(int wt_tim) // 指定時間内の受信処理
 		{
 			int dt;
-			// The deadline is a tick count in ms. If GetTickCount wraps past int.MaxValue during
-			// the wait, the loop ends at once.
+			// The deadline is a tick count in ms. The loop compares the difference, which stays
+			// correct when the sum wraps past int.MaxValue.
 			dt = GetTickCount() + wt_tim;
 
 			do
@@ -820,7 +823,7 @@ namespace USB_UNIV_IONS
 				}
 				WaitH(10); // CPU休止 10ms
 				erf = 1;
-			} while (GetTickCount() < dt);
+			} while (GetTickCount() - dt < 0);
 
 			return erf;
 		}

@@ -454,12 +454,12 @@ namespace USB_UNIV_IONS
         /// ダブルワード設定
         /// </summary>
         /// <param name="BD">ブロック番号 0:上段 1:下段</param>
-        /// <param name="nNo">入力ブロック番号 0 ~ 6</param>
+        /// <param name="nNo">入力ブロック番号 0 ~ 4</param>
         /// <param name="wDat">入力する値 0 ~ 4294967296</param>
         /// <returns></returns>
         public static string OutputDWord(int BD, int nNo, long dwDat)
         {
-            if ((nNo > 6) || (BD > 8))
+            if ((nNo > 4) || (BD > 8))
             {
                 return "";
             }
@@ -468,8 +468,7 @@ namespace USB_UNIV_IONS
             long datm;
             int outS;
 
-            // The value is masked to the low 32 bits. Starts above 33 exceed 64 pins, so XbufToStr
-            // returns an empty data string.
+            // The value is masked to the low 32 bits.
             datm = dwDat & 4294967295;
             outS = nNo * 8 + 1;
             for (i = 0; i < 32; i++)
@@ -590,11 +589,11 @@ namespace USB_UNIV_IONS
         /// 
         /// </summary>
         /// <param name="BD">ブロック番号 0:上段 1:下段</param>
-        /// <param name="nNo">入力ブロック番号 0 ~ 6</param>
+        /// <param name="nNo">入力ブロック番号 0 ~ 4</param>
         /// <returns></returns>
         public static long InputDword(int BD, int nNo)
         {
-            if ((nNo > 6) || (BD > 8))
+            if ((nNo > 4) || (BD > 8))
             {
                 return 0;
             }
@@ -604,9 +603,8 @@ namespace USB_UNIV_IONS
             a = nNo * 8 + 1;
             inpStr = InputPoint(BD, a, 32);
 
-            // HexToInt builds the value in an int, so a 32-bit reading with the top bit set comes
-            // back negative before it is widened to long.
-            return (HexToInt(inpStr));
+            // HexToInt builds the value in an int, so it is masked back to the unsigned 32 bits.
+            return (HexToInt(inpStr) & 4294967295);
         }
       
         /// <summary>
@@ -818,8 +816,12 @@ namespace USB_UNIV_IONS
         public static void GetStatus()
         {
             flg = UsbSndGetRep("FC", 0);
-            // The switch flags are the two hex digits at offset 3. This is parsed before flg is
-            // checked, so a failed reply throws here.
+            // The switch flags are the two hex digits at offset 3, read once the reply came back.
+            if (flg != 0)
+            {
+                TimeOutMessage();
+                return;
+            }
             ExtIoF = HexToInt(gRcv.Substring(3, 2));
             WaitH(10);
             flg = UsbSndGetRep("V", 0);    // バージョン確認...タイムアウトとかが効かないためUsbSndGetRep()を推奨
@@ -1006,8 +1008,8 @@ namespace USB_UNIV_IONS
         public static int UsbGetRep(int wt_tim)
         {
             int i;
-            // The deadline comes from GetTickCount, which is a 32-bit millisecond counter. The >=
-            // comparison does not hold across a counter wrap.
+            // The deadline comes from GetTickCount, which is a 32-bit millisecond counter. Comparing
+            // the difference holds across a counter wrap.
             i = GetTickCount() + wt_tim;
             while (true)
             {
@@ -1019,7 +1021,7 @@ namespace USB_UNIV_IONS
                 // The 10 ms pause between reads keeps the UI pumping through WaitH.
                 WaitH(10);
                 erf = 1;
-                if (GetTickCount() >= i)
+                if (GetTickCount() - i >= 0)
                 {
                     break;
                 }

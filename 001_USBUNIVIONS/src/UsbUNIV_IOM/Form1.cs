@@ -212,9 +212,9 @@ namespace UsbUNIV_IOM
 			int Bd, pt, idat;
 			string rt;
 			Bd = HexToIntOne(cmbByteBD.Text);
-			// HexToIntTow reads exactly two characters. The "0" prefix pads a one-digit entry; a
-			// blank entry gives "0", which is too short for it.
-			idat = HexToIntTow(RightStr("0" + txtByteDT.Text, 2));
+			// HexToIntTow reads exactly two characters. The "00" prefix pads a one-digit or a
+			// blank entry to two.
+			idat = HexToIntTow(RightStr("00" + txtByteDT.Text, 2));
 
 			switch (cmbBytePIN.SelectedIndex)
 			{
