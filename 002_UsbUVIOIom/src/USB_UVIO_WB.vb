@@ -160,7 +160,7 @@ Module USB_UVIO_WB
         Dim mdat As Int32
         Dim mno As Int32, stpin As Short
 
-        If (nNo > 6) Or (BD > 8) Then Return ""
+        If (nNo > 4) Or (BD > 8) Then Return ""
 
         mdat = dwDat And &HFFFFFFFF
         stpin = CType(nNo * 8 + 1, Short)
@@ -232,14 +232,14 @@ Module USB_UVIO_WB
         If (nNo > 6) Or (BD > 8) Then Return CType(0, Int32)
         stpin = CType(nNo * 8 + 1, Short)
         Stmp = UioInputPoint(BD, nBuffer, stpin, 16)
-        Return CType(Val("&H" & Stmp) And &HFFFFFFFF, Int32)
+        Return CType(Val("&H" & Stmp & "&") And &HFFFFFFFF, Int32)
     End Function
 
     Public Function UioInputDword(ByRef BD As Short, ByVal nNo As Int32) As Int32
         ' 1dword単位入力
         Dim stpin As Short
         Dim Stmp As String
-        If (nNo > 6) Or (BD > 8) Then Return CType(0, Int32)
+        If (nNo > 4) Or (BD > 8) Then Return CType(0, Int32)
         stpin = CType(nNo * 8 + 1, Short)
         Stmp = UioInputPoint(BD, nBuffer, stpin, 32)
         Return CType(Val("&H" & Stmp & "&") And &HFFFFFFFF, Int32)
@@ -283,14 +283,14 @@ Module USB_UVIO_WB
         If (nNo > 6) Or (BD > 8) Then Return CType(0, Int32)
         stpin = CType(nNo * 8 + 1, Short)
         Stmp = UioQinputPoint(BD, nBuffer, stpin, 16)
-        Return CType(Val("&H" & Stmp) And &HFFFFFFFF, Int32)
+        Return CType(Val("&H" & Stmp & "&") And &HFFFFFFFF, Int32)
     End Function
 
     Public Function UioQinputDword(ByRef BD As Short, ByVal nNo As Int32) As Int32
         ' 1dword単位入力
         Dim stpin As Short
         Dim Stmp As String
-        If (nNo > 6) Or (BD > 8) Then Return CType(0, Int32)
+        If (nNo > 4) Or (BD > 8) Then Return CType(0, Int32)
         stpin = CType(nNo * 8 + 1, Short)
         Stmp = UioQinputPoint(BD, nBuffer, stpin, 32)
         Return CType(Val("&H" & Stmp & "&") And &HFFFFFFFF, Int32)

@@ -119,7 +119,7 @@ ErrEND:
         End Select
 
         With frmUsbUVIOMain
-            If n < 6 Then
+            If n <= ClickSnd2 Then
                 i = sndPlaySound(DirData & m & ".wav", 1)
             End If
         End With

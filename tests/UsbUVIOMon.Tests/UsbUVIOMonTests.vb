@@ -87,6 +87,8 @@ Public Class UsbUVIOMonTests
                 form.cmbDWordInPIN.SelectedIndex = 1
                 form.cmdDWordInp.PerformClick()
                 Assert.Equal("0012ABCD", form.lblDWordInDT.Text)
+                Assert.Equal(&HABCD, UioInputWord(1, 4))
+                Assert.Equal(&HABCD, UioQinputWord(1, 4))
                 UioOutputDWord(1, 4, &HABCD)
                 form.cmdDWordInp.PerformClick()
                 Assert.Equal("0000ABCD", form.lblDWordInDT.Text)
