@@ -19,7 +19,7 @@ namespace UsbUNIV_IOM
 		int idxa = 5;
 		int OptIdx = 0; 
 		int[,] PTNUM = new int[2, 4]; // 使用したIOボード基板 0=odd(PT1-3), 1=even(PT2-4)
-		bool Monf = new bool ();
+		bool Monf = false;
 
 		// モニタ用基板テーブル
 		int[] BlkMonTbl = new int[64/8];
@@ -36,38 +36,20 @@ namespace UsbUNIV_IOM
 
 		private void Form1_Load(object sender, System.EventArgs e)
 		{
-			lblIO1 = new Label[8];
-			lblIO2 = new Label[8];
-			lblION = new Label[4];
-			optPort = new RadioButton[ 4];
-			{
-                lblIO1 = new Label[] { lblIO1_0, lblIO1_1, lblIO1_2, lblIO1_3, lblIO1_4, lblIO1_5, lblIO1_6, lblIO1_7 };
-                lblIO2 = new Label[] { lblIO2_0, lblIO2_1, lblIO2_2, lblIO2_3, lblIO2_4, lblIO2_5, lblIO2_6, lblIO2_7 };
-                lblION = new Label[] { lblION_0, lblION_1, lblION_2, lblION_3 };
-                optPort = new RadioButton[] { optPort_0, optPort_1, optPort_2, optPort_3 };
-            }
+			lblIO1 = new Label[] { lblIO1_0, lblIO1_1, lblIO1_2, lblIO1_3, lblIO1_4, lblIO1_5, lblIO1_6, lblIO1_7 };
+			lblIO2 = new Label[] { lblIO2_0, lblIO2_1, lblIO2_2, lblIO2_3, lblIO2_4, lblIO2_5, lblIO2_6, lblIO2_7 };
+			lblION = new Label[] { lblION_0, lblION_1, lblION_2, lblION_3 };
+			optPort = new RadioButton[] { optPort_0, optPort_1, optPort_2, optPort_3 };
 
 			int i;
 			for (i = 0; i <= 7; i++)
 			{
-				{
-                    ref var withBlock1 = ref lblIO1[i];
-                    withBlock1.Tag = i;
-                }
-				{
-                    ref var withBlock2 = ref lblIO2[i];
-                    withBlock2.Tag = i;
-                }
+				lblIO1[i].Tag = i;
+				lblIO2[i].Tag = i;
 				if (i <= 3)
 				{
-					{
-                        ref var withBlock3 = ref lblION[i];
-                        withBlock3.Tag = i;
-                    }
-					{
-                        ref var withBlock4 = ref optPort[i];
-                        withBlock4.Tag = i;
-                    }
+					lblION[i].Tag = i;
+					optPort[i].Tag = i;
 				}
 			}
 			USB_UNIV_IONS.UNIV_IO.OpenFlag = false;
@@ -219,28 +201,28 @@ namespace UsbUNIV_IOM
 			switch (cmbBytePIN.SelectedIndex)
 			{
 				case 0:
-                    rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, 0, idat);
+                    rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, USB_UNIV_IONS.UNIV_IO.OUT1_8, idat);
 					break;
 				case 1:
-					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, 1, idat);
+					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, USB_UNIV_IONS.UNIV_IO.OUT9_16, idat);
 					break;
 				case 2:
-					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, 2, idat);
+					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, USB_UNIV_IONS.UNIV_IO.OUT17_24, idat);
 					break;
 				case 3:
-					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, 3, idat);
+					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, USB_UNIV_IONS.UNIV_IO.OUT25_32, idat);
 					break;
 				case 4:
-					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, 4, idat);
+					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, USB_UNIV_IONS.UNIV_IO.OUT33_40, idat);
 					break;
 				case 5:
-					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, 5, idat);
+					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, USB_UNIV_IONS.UNIV_IO.OUT41_48, idat);
 					break;
 				case 6:
-					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, 6, idat);
+					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, USB_UNIV_IONS.UNIV_IO.OUT49_56, idat);
 					break;
 				case 7:
-					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, 7, idat);
+					rt = USB_UNIV_IONS.UNIV_IO.OutputByte(Bd, USB_UNIV_IONS.UNIV_IO.OUT57_64, idat);
 					break;
 			}
 		}
@@ -257,17 +239,17 @@ namespace UsbUNIV_IOM
 			switch (cmbWordPIN.SelectedIndex)
 			{
 				case 0:
-                    rt = USB_UNIV_IONS.UNIV_IO.OutputWord(Bd, 0, idat);
+                    rt = USB_UNIV_IONS.UNIV_IO.OutputWord(Bd, USB_UNIV_IONS.UNIV_IO.OUT1_16, idat);
 					break;
 				case 1:
 					// The word start is given in byte units: word selection n starts at byte 2n.
-					rt = USB_UNIV_IONS.UNIV_IO.OutputWord(Bd, 2, idat);
+					rt = USB_UNIV_IONS.UNIV_IO.OutputWord(Bd, USB_UNIV_IONS.UNIV_IO.OUT17_32, idat);
 					break;
 				case 2:
-					rt = USB_UNIV_IONS.UNIV_IO.OutputWord(Bd, 4, idat);
+					rt = USB_UNIV_IONS.UNIV_IO.OutputWord(Bd, USB_UNIV_IONS.UNIV_IO.OUT33_48, idat);
 					break;
 				case 3:
-					rt = USB_UNIV_IONS.UNIV_IO.OutputWord(Bd, 6, idat);
+					rt = USB_UNIV_IONS.UNIV_IO.OutputWord(Bd, USB_UNIV_IONS.UNIV_IO.OUT49_64, idat);
 					break;
 			}
 		}
@@ -283,11 +265,11 @@ namespace UsbUNIV_IOM
 			switch (cmbDWordPIN.SelectedIndex)
 			{
 				case 0:
-					rt = USB_UNIV_IONS.UNIV_IO.OutputDWord(Bd, 0, idat);
+					rt = USB_UNIV_IONS.UNIV_IO.OutputDWord(Bd, USB_UNIV_IONS.UNIV_IO.OUT1_32, idat);
 					break;
 				case 1:
 					// The second double word starts at byte 4.
-					rt = USB_UNIV_IONS.UNIV_IO.OutputDWord(Bd, 4, idat);
+					rt = USB_UNIV_IONS.UNIV_IO.OutputDWord(Bd, USB_UNIV_IONS.UNIV_IO.OUT33_64, idat);
 					break;
 			}
 		}
@@ -333,28 +315,28 @@ namespace UsbUNIV_IOM
 			switch (cmbByteInPIN.SelectedIndex)
 			{
 				case 0:
-                    idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, 0);
+                    idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, USB_UNIV_IONS.UNIV_IO.IN1_8);
 					break;
 				case 1:
-					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, 1);
+					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, USB_UNIV_IONS.UNIV_IO.IN9_16);
 					break;
 				case 2:
-					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, 2);
+					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, USB_UNIV_IONS.UNIV_IO.IN17_24);
 					break;
 				case 3:
-					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, 3);
+					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, USB_UNIV_IONS.UNIV_IO.IN25_32);
 					break;
 				case 4:
-					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, 4);
+					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, USB_UNIV_IONS.UNIV_IO.IN33_40);
 					break;
 				case 5:
-					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, 5);
+					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, USB_UNIV_IONS.UNIV_IO.IN41_48);
 					break;
 				case 6:
-					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, 6);
+					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, USB_UNIV_IONS.UNIV_IO.IN49_56);
 					break;
 				case 7:
-					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, 7);
+					idat = USB_UNIV_IONS.UNIV_IO.InputByte(Bd, USB_UNIV_IONS.UNIV_IO.IN57_64);
 					break;
 			}
 			// The value is padded to two hex digits for display; larger values keep only their
@@ -369,16 +351,16 @@ namespace UsbUNIV_IOM
 			switch (cmbWordInPIN.SelectedIndex)
 			{
 				case 0:
-					idat = USB_UNIV_IONS.UNIV_IO.InputWord(Bd, 0);
+					idat = USB_UNIV_IONS.UNIV_IO.InputWord(Bd, USB_UNIV_IONS.UNIV_IO.IN1_16);
 					break;
 				case 1:
-					idat = USB_UNIV_IONS.UNIV_IO.InputWord(Bd, 2);
+					idat = USB_UNIV_IONS.UNIV_IO.InputWord(Bd, USB_UNIV_IONS.UNIV_IO.IN17_32);
 					break;
 				case 2:
-					idat = USB_UNIV_IONS.UNIV_IO.InputWord(Bd, 4);
+					idat = USB_UNIV_IONS.UNIV_IO.InputWord(Bd, USB_UNIV_IONS.UNIV_IO.IN33_48);
 					break;
 				case 3:
-					idat = USB_UNIV_IONS.UNIV_IO.InputWord(Bd, 6);
+					idat = USB_UNIV_IONS.UNIV_IO.InputWord(Bd, USB_UNIV_IONS.UNIV_IO.IN49_64);
 					break;
 			}
 			lblWordInDT.Text = RightStr("000" + idat.ToString("X"), 4);
@@ -392,10 +374,10 @@ namespace UsbUNIV_IOM
 			switch (cmbDWordInPIN.SelectedIndex)
 			{
 				case 0:
-					idat = USB_UNIV_IONS.UNIV_IO.InputDword(Bd, 0);
+					idat = USB_UNIV_IONS.UNIV_IO.InputDword(Bd, USB_UNIV_IONS.UNIV_IO.IN1_32);
 					break;
 				case 1:
-					idat = USB_UNIV_IONS.UNIV_IO.InputDword(Bd, 4);
+					idat = USB_UNIV_IONS.UNIV_IO.InputDword(Bd, USB_UNIV_IONS.UNIV_IO.IN33_64);
 					break;
 			}
 			lblDWordInDT.Text = RightStr("0000000" + idat.ToString("X"), 8);
@@ -406,7 +388,7 @@ namespace UsbUNIV_IOM
 			int Bd, pt, idat;
 			Bd = HexToIntOne(cmbBtInBD.Text);
 			pt = Convert.ToInt32(cmbBtInPIN.Text);
-			idat = (int)USB_UNIV_IONS.UNIV_IO.BitIinp(Bd, pt);
+			idat = USB_UNIV_IONS.UNIV_IO.BitIinp(Bd, pt);
 			lblBitInDT.Text = idat.ToString("X");
 		}
 
@@ -556,15 +538,13 @@ namespace UsbUNIV_IOM
 			{
 				if (USB_UNIV_IONS.UNIV_IO.OpenFlag)
 				{
-					{ ref var withBlock1 = ref lblConf;
-					withBlock1.BackColor = ColorTranslator.FromOle(0x80FF80);
-					withBlock1.Text = spn + "Comm  On"; }
+					lblConf.BackColor = ColorTranslator.FromOle(0x80FF80);
+					lblConf.Text = spn + "Comm  On";
 				}
 				else
 				{
-					{ ref var withBlock2 = ref lblConf;
-						withBlock2.BackColor = ColorTranslator.FromOle(0x8080FF);
-						withBlock2.Text = spn + "Comm Off"; }
+					lblConf.BackColor = ColorTranslator.FromOle(0x8080FF);
+					lblConf.Text = spn + "Comm Off";
 				}
 				OpenFlagS = USB_UNIV_IONS.UNIV_IO.OpenFlag;
 			}
@@ -720,9 +700,9 @@ namespace UsbUNIV_IOM
 			h = h.ToUpper();
 			for (int i = 0; i < h.Length; i++)
 			{
-				char hh = Convert.ToChar(h[i]);
+				char hh = h[i];
 
-                if (Convert.ToInt16(hh) > 64)
+                if (hh > 64)
 					SS = SS | hh - 55;
 				else
 					SS = SS | hh - 48;
@@ -740,14 +720,14 @@ namespace UsbUNIV_IOM
 			int SS = 0;
 			// VB 16 -> 10進数
 			h = h.ToUpper();
-			char hh = Convert.ToChar(h[0]);
-			if (Convert.ToInt16(hh)  > 64)
+			char hh = h[0];
+			if (hh > 64)
 				SS = hh - 55;
 			else
 				SS = hh - 48;
 			SS = SS << 4;
-			hh = Convert.ToChar(h[1]);
-			if (Convert.ToInt16(hh) > 64)
+			hh = h[1];
+			if (hh > 64)
 				SS = SS | hh - 55;
 			else
 				SS = SS | hh - 48;
@@ -761,8 +741,8 @@ namespace UsbUNIV_IOM
 			// VB 16 -> 10進数
 			int SS = 0;
 			h = h.ToUpper();
-			char hh = Convert.ToChar(h[0]);
-			if (Convert.ToInt16(hh) > 64)
+			char hh = h[0];
+			if (hh > 64)
 				SS = hh - 55;
 			else
 				SS = hh - 48;
