@@ -10,7 +10,7 @@ Partial Friend Class frmUsbUVIOMain
     'Set UIO Port Enable for IO 0-7bit
 
     Private Sub SetPortEnable(ByRef Index As Short)
-        Dim i, t As Short
+        Dim i As Short
 
         PTiom = Index
         If CloseF = 0 Then
@@ -34,8 +34,7 @@ Partial Friend Class frmUsbUVIOMain
                 lblION.Item(i).Text = "I/O Board" & Hex(PTiom * 2 + i \ 2 + 1)
             Next i
         End If
-        t = 5
-        PlaySound(t)
+        PlaySound(ClickSnd)
     End Sub
 
     Private Sub optPort_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optPort.CheckedChanged
@@ -149,9 +148,7 @@ Partial Friend Class frmUsbUVIOMain
             Else
                 UioBitOff(PTiom * 2 + 1, index * 8 + j \ 2 + 1)
             End If
-            Dim i As Short
-            i = 5
-            PlaySound(i)
+            PlaySound(ClickSnd)
         End If
     End Sub
 
@@ -184,9 +181,7 @@ Partial Friend Class frmUsbUVIOMain
             Else
                 UioBitOff(PTiom * 2 + 2, index * 8 + j \ 2 + 1)
             End If
-            Dim i As Short
-            i = 5
-            PlaySound(i)
+            PlaySound(ClickSnd)
         End If
     End Sub
 
@@ -228,7 +223,7 @@ Partial Friend Class frmUsbUVIOMain
         ConFlg = 0
 
         Me.Controls("lblConf").BackColor = System.Drawing.ColorTranslator.FromOle(&H80FFFF)
-        Me.Controls("lblConf").Text = "               Comm Off"
+        Me.Controls("lblConf").Text = spn + "Comm Off"
         For ii = 0 To 7
             lblIO.Item(ii).Enabled = False
             lblIO2.Item(ii).Enabled = False

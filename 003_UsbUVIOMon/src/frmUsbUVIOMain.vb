@@ -185,7 +185,7 @@ Partial Friend Class frmUsbUVIOMain
 	''' change only while open (CloseF = 0); the sound plays either way.
 	''' </summary>
 	Private Sub SetPortEnable(ByRef Index As Short)
-		Dim j, k As Short
+		Dim j As Short
 		PTiom = Index
 		If CloseF = 0 Then
 			For j = 0 To 7 - 0
@@ -208,8 +208,7 @@ Partial Friend Class frmUsbUVIOMain
 				lblION(j).Text = "I/O Board" & Hex(PTiom * 2 + j \ 2 + 1)
 			Next j
 		End If
-		k = 5
-		Call PlaySound(k)
+		Call PlaySound(ClickSnd)
 	End Sub
 	
 	Private Sub optPort_CheckedChanged(ByVal eventSender As System.Object, ByVal eventArgs As System.EventArgs) Handles optPort.CheckedChanged
@@ -353,7 +352,6 @@ Partial Friend Class frmUsbUVIOMain
 		' HpY          Position in label   Y
 		
 		' setting
-		Dim PTN As Short
 		
 		Xwidth = 152
 		Ywidth = 152
@@ -389,8 +387,7 @@ Partial Friend Class frmUsbUVIOMain
 			End If
 			
 			' beep sound port0
-			PTN = 5
-			Call PlaySound(PTN)
+			Call PlaySound(ClickSnd)
 			
 		End If
 		
@@ -438,7 +435,6 @@ Partial Friend Class frmUsbUVIOMain
 		
 		
 		' setting
-		Dim PTN As Short
 		
 		Xwidth = 152
 		Ywidth = 152
@@ -469,8 +465,7 @@ Partial Friend Class frmUsbUVIOMain
 			End If
 			
 			' beep sound port1
-			PTN = 5
-			Call PlaySound(PTN)
+			Call PlaySound(ClickSnd)
 			
 		End If
 		
@@ -546,7 +541,7 @@ Partial Friend Class frmUsbUVIOMain
 		ConFlg = 0
 		' FromOle reads &H8080FF as blue-green-red, giving red FF, green 80, blue 80.
 		Me.Controls("lblConf").BackColor = System.Drawing.ColorTranslator.FromOle(&H8080FF)
-		Me.Controls("lblConf").Text = "               Comm Off"
+		Me.Controls("lblConf").Text = spn + "Comm Off"
 		
 		For i = 0 To 7
 			lblIO(i).Enabled = False
@@ -594,21 +589,21 @@ ErrorHandler:
 		' The row is the byte offset 0 to 7, e.g. "OUT 9_16" sends offset 1.
 		Select Case cmbBytePIN.SelectedIndex
 			Case 0
-				ms = UioOutputByte(ByteG, 0, Dt)
+				ms = UioOutputByte(ByteG, UNIVIO_OUT1_8, Dt)
 			Case 1
-				ms = UioOutputByte(ByteG, 1, Dt)
+				ms = UioOutputByte(ByteG, UNIVIO_OUT9_16, Dt)
 			Case 2
-				ms = UioOutputByte(ByteG, 2, Dt)
+				ms = UioOutputByte(ByteG, UNIVIO_OUT17_24, Dt)
 			Case 3
-				ms = UioOutputByte(ByteG, 3, Dt)
+				ms = UioOutputByte(ByteG, UNIVIO_OUT25_32, Dt)
 			Case 4
-				ms = UioOutputByte(ByteG, 4, Dt)
+				ms = UioOutputByte(ByteG, UNIVIO_OUT33_40, Dt)
 			Case 5
-				ms = UioOutputByte(ByteG, 5, Dt)
+				ms = UioOutputByte(ByteG, UNIVIO_OUT41_48, Dt)
 			Case 6
-				ms = UioOutputByte(ByteG, 6, Dt)
+				ms = UioOutputByte(ByteG, UNIVIO_OUT49_56, Dt)
 			Case 7
-				ms = UioOutputByte(ByteG, 7, Dt)
+				ms = UioOutputByte(ByteG, UNIVIO_OUT57_64, Dt)
 		End Select
 		
 	End Sub
@@ -624,13 +619,13 @@ ErrorHandler:
 		' Word rows map to byte offsets 0, 2, 4 and 6, e.g. "OUT 17_32" is row 1, offset 2.
 		Select Case cmbWordPIN.SelectedIndex
 			Case 0
-				ms = UioOutputWord(ByteG, 0, Dt)
+				ms = UioOutputWord(ByteG, UNIVIO_OUT1_16, Dt)
 			Case 1
-				ms = UioOutputWord(ByteG, 2, Dt)
+				ms = UioOutputWord(ByteG, UNIVIO_OUT17_32, Dt)
 			Case 2
-				ms = UioOutputWord(ByteG, 4, Dt)
+				ms = UioOutputWord(ByteG, UNIVIO_OUT33_48, Dt)
 			Case 3
-				ms = UioOutputWord(ByteG, 6, Dt)
+				ms = UioOutputWord(ByteG, UNIVIO_OUT49_64, Dt)
 		End Select
 		
 	End Sub
@@ -646,9 +641,9 @@ ErrorHandler:
 		' DWord rows map to byte offsets 0 and 4.
 		Select Case cmbDWordPIN.SelectedIndex
 			Case 0
-				ms = UioOutputDWord(ByteG, 0, Dt)
+				ms = UioOutputDWord(ByteG, UNIVIO_OUT1_32, Dt)
 			Case 1
-				ms = UioOutputDWord(ByteG, 4, Dt)
+				ms = UioOutputDWord(ByteG, UNIVIO_OUT33_64, Dt)
 		End Select
 		
 	End Sub
@@ -730,21 +725,21 @@ ErrorHandler:
 		
 		Select Case cmbByteInPIN.SelectedIndex
 			Case 0
-				Dt = UioInputByte(BytG, 0)
+				Dt = UioInputByte(BytG, UNIVIO_IN1_8)
 			Case 1
-				Dt = UioInputByte(BytG, 1)
+				Dt = UioInputByte(BytG, UNIVIO_IN9_16)
 			Case 2
-				Dt = UioInputByte(BytG, 2)
+				Dt = UioInputByte(BytG, UNIVIO_IN17_24)
 			Case 3
-				Dt = UioInputByte(BytG, 3)
+				Dt = UioInputByte(BytG, UNIVIO_IN25_32)
 			Case 4
-				Dt = UioInputByte(BytG, 4)
+				Dt = UioInputByte(BytG, UNIVIO_IN33_40)
 			Case 5
-				Dt = UioInputByte(BytG, 5)
+				Dt = UioInputByte(BytG, UNIVIO_IN41_48)
 			Case 6
-				Dt = UioInputByte(BytG, 6)
+				Dt = UioInputByte(BytG, UNIVIO_IN49_56)
 			Case 7
-				Dt = UioInputByte(BytG, 7)
+				Dt = UioInputByte(BytG, UNIVIO_IN57_64)
 		End Select
 		
 		
@@ -762,13 +757,13 @@ ErrorHandler:
 		' Same offsets as the word output rows.
 		Select Case cmbWordInPIN.SelectedIndex
 			Case 0
-				Dt = UioInputWord(ByteG, 0)
+				Dt = UioInputWord(ByteG, UNIVIO_IN1_16)
 			Case 1
-				Dt = UioInputWord(ByteG, 2)
+				Dt = UioInputWord(ByteG, UNIVIO_IN17_32)
 			Case 2
-				Dt = UioInputWord(ByteG, 4)
+				Dt = UioInputWord(ByteG, UNIVIO_IN33_48)
 			Case 3
-				Dt = UioInputWord(ByteG, 6)
+				Dt = UioInputWord(ByteG, UNIVIO_IN49_64)
 		End Select
 		
 		' Padded to four digits, e.g. &H3A gives "0003A", then "003A".
@@ -783,9 +778,9 @@ ErrorHandler:
 		ByteG = Val(cmbDWordInBD.Text)
 		Select Case cmbDWordInPIN.SelectedIndex
 			Case 0
-				Dt = UioInputDword(ByteG, 0)
+				Dt = UioInputDword(ByteG, UNIVIO_IN1_32)
 			Case 1
-				Dt = UioInputDword(ByteG, 4)
+				Dt = UioInputDword(ByteG, UNIVIO_IN33_64)
 		End Select
 		
 		' Padded to eight hex digits.
