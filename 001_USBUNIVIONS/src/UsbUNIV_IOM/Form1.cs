@@ -769,7 +769,7 @@ namespace UsbUNIV_IOM
 		{
 			string alpha = "ABCDEFGHIJKLMN";
 			txtTest.Text = UNIV_IO.StrReverse(alpha);
-			string rt = UNIV_IO.OutputByte(1, 0, 0x69);
+			string rt = UNIV_IO.OutputByte(1, UNIV_IO.OUT1_8, 0x69);
         }
 	}
 }
